@@ -66,7 +66,9 @@ Public Class frmMain
 
     Private Sub frmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The derived column is dropped before saving so it is not written to the file; load adds
-        ' it again, and Columns.Add would throw if ReadXml had already created it.
+        ' it again, and Columns.Add would throw if ReadXml had already created it. When the load
+        ' failed there is no table, and the file is left as it was.
+        If dtMinerals Is Nothing Then Exit Sub
         dtMinerals.Columns.Remove("MinVolume")
         dsConfig.WriteXml("CyvaNorConfig.xml")
     End Sub
@@ -174,6 +176,7 @@ Public Class frmMain
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Elapsed time comes from the clock rather than from counting ticks, so late ticks cause
         ' no drift.
+        Dim lastelapsed As Long = elapsed
         elapsed = Now.Subtract(_Started).TotalSeconds
 
         Dim thours, tminutes As Int16
@@ -195,9 +198,8 @@ Public Class frmMain
 
         Dim et As Double
         et = ((Now.Subtract(_Started).TotalMilliseconds) / 1000)
-        ' This beeps once per whole 180 s cycle. Several 250 ms ticks can round to the same
-        ' second.
-        If elapsed > 0 And elapsed Mod (3 * 60) = 0 Then Beep()
+        ' This beeps once per whole 180 s cycle, on the first tick that reaches it.
+        If elapsed \ (3 * 60) > lastelapsed \ (3 * 60) Then Beep()
 
         Dim ore As Integer = 0
         Try

@@ -101,5 +101,14 @@ Public Class JobTests
         Assert.Equal("Veldspar", main.cboMins.SelectedItem)
         Assert.Equal("1000", main.txtM3.Text)
         main.Close()
+
+        dtMinerals = Nothing
+        Dim dismiss As New Timer With {.Interval = 50}
+        AddHandler dismiss.Tick, Sub() Application.OpenForms.Cast(Of Form).Where(Function(f) Not TypeOf f Is frmMain).ToList().ForEach(Sub(f) f.Close())
+        dismiss.Start()
+        main = StartMain("")
+        dismiss.Dispose()
+        main.Close()
+        Assert.Equal("", File.ReadAllText("CyvaNorConfig.xml"))
     End Sub
 End Class
