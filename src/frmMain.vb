@@ -20,7 +20,6 @@ Public Class frmMain
     Private Sub recalc()
 
         Dim thours As Integer
-        Dim thoursRem As String
         Dim tminutes As Integer
         Dim tseconds As Integer
         Dim tempy As String
