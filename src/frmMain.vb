@@ -72,7 +72,7 @@ Public Class frmMain
         dsConfig.WriteXml("CyvaNorConfig.xml")
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         dsConfig = New DataSet("CyvaNorConfig")
 
@@ -214,9 +214,9 @@ Public Class frmMain
         ' gives units per second, for example 500/180/0.1 = 27.8.
         Dim beltcap As Double = Yield / 180
 
-        Dim m3MinuteCap As Double = beltcap / _Volume
+        Dim unitsPerSecond As Double = beltcap / _Volume
 
-        Dim remores As Integer = ore - (m3MinuteCap * et)
+        Dim remores As Integer = ore - (unitsPerSecond * et)
         If remores < 0 Then
             remores = 0
         Else
